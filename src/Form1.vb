@@ -51,8 +51,7 @@ Public Class Form1
         Try
             CargarFuente(cbxCodigos.Text)
         Catch ex As Exception
-            ' Style 16 is MsgBoxStyle.Critical.
-            MsgBox(ex.Message, 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
