@@ -23,10 +23,8 @@ Public Class Form1
     End Function
 
     Public Function FormatoCodigoBarras(ByVal code As String) As String
-        Dim codigo As String = String.Empty
         ' Returns the text unchanged.
-        codigo = String.Format("{0}", code)
-        Return codigo
+        Return String.Format("{0}", code)
     End Function
 
     Private Sub btnGenerar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerar.Click
